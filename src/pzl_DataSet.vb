@@ -1,0 +1,2 @@
+Partial Public Class pzl_DataSet
+End Class
