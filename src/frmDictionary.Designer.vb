@@ -42,6 +42,7 @@ Partial Class frmDictionary
         Me.Label3 = New System.Windows.Forms.Label()
         Me.ToolStrip1 = New System.Windows.Forms.ToolStrip()
         Me.btnSave = New System.Windows.Forms.ToolStripButton()
+        Me.btnAdd = New System.Windows.Forms.ToolStripButton()
         Me.StatusStrip1 = New System.Windows.Forms.StatusStrip()
         Me.stsMessage = New System.Windows.Forms.ToolStripStatusLabel()
         CType(Me.Pzl_DataSet, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -72,6 +73,7 @@ Partial Class frmDictionary
         '
         'TblDictionary_4DataGridView
         '
+        Me.TblDictionary_4DataGridView.AllowUserToAddRows = False
         Me.TblDictionary_4DataGridView.AutoGenerateColumns = False
         Me.TblDictionary_4DataGridView.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.Fill
         Me.TblDictionary_4DataGridView.BackgroundColor = System.Drawing.Color.FromArgb(CType(CType(247, Byte), Integer), CType(CType(247, Byte), Integer), CType(CType(247, Byte), Integer))
@@ -113,6 +115,7 @@ Partial Class frmDictionary
         '
         'TblDictionary_5DataGridView
         '
+        Me.TblDictionary_5DataGridView.AllowUserToAddRows = False
         Me.TblDictionary_5DataGridView.AutoGenerateColumns = False
         Me.TblDictionary_5DataGridView.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.Fill
         Me.TblDictionary_5DataGridView.BackgroundColor = System.Drawing.Color.FromArgb(CType(CType(247, Byte), Integer), CType(CType(247, Byte), Integer), CType(CType(247, Byte), Integer))
@@ -154,6 +157,7 @@ Partial Class frmDictionary
         '
         'TblDictionary_6DataGridView
         '
+        Me.TblDictionary_6DataGridView.AllowUserToAddRows = False
         Me.TblDictionary_6DataGridView.AutoGenerateColumns = False
         Me.TblDictionary_6DataGridView.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.Fill
         Me.TblDictionary_6DataGridView.BackgroundColor = System.Drawing.Color.FromArgb(CType(CType(247, Byte), Integer), CType(CType(247, Byte), Integer), CType(CType(247, Byte), Integer))
@@ -195,7 +199,7 @@ Partial Class frmDictionary
         '
         'ToolStrip1
         '
-        Me.ToolStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.btnSave})
+        Me.ToolStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.btnSave, Me.btnAdd})
         Me.ToolStrip1.Location = New System.Drawing.Point(0, 0)
         Me.ToolStrip1.Name = "ToolStrip1"
         Me.ToolStrip1.Size = New System.Drawing.Size(560, 26)
@@ -211,6 +215,16 @@ Partial Class frmDictionary
         Me.btnSave.Name = "btnSave"
         Me.btnSave.Size = New System.Drawing.Size(60, 23)
         Me.btnSave.Text = "&Save"
+        '
+        'btnAdd
+        '
+        Me.btnAdd.Font = New System.Drawing.Font("Comic Sans MS", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.btnAdd.ForeColor = System.Drawing.Color.Navy
+        Me.btnAdd.Image = My.Resources.Resources.document
+        Me.btnAdd.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.btnAdd.Name = "btnAdd"
+        Me.btnAdd.Size = New System.Drawing.Size(90, 23)
+        Me.btnAdd.Text = "&Add Word"
         '
         'StatusStrip1
         '
@@ -284,6 +298,7 @@ Partial Class frmDictionary
     Friend WithEvents Label3 As System.Windows.Forms.Label
     Friend WithEvents ToolStrip1 As System.Windows.Forms.ToolStrip
     Friend WithEvents btnSave As System.Windows.Forms.ToolStripButton
+    Friend WithEvents btnAdd As System.Windows.Forms.ToolStripButton
     Friend WithEvents StatusStrip1 As System.Windows.Forms.StatusStrip
     Friend WithEvents stsMessage As System.Windows.Forms.ToolStripStatusLabel
 End Class

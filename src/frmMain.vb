@@ -38,7 +38,11 @@ Public Class frmMain
 
         Try
             ' Commits the edits pending in the bound text boxes into the DataRow; Update only
-            ' writes committed changes.
+            ' writes committed changes. Mono's EndEdit leaves out text set from code, so the found
+            ' boxes write theirs first.
+            For Each box In {txtFourFound, txtFiveFound, txtSixFound}
+                box.DataBindings("Text").WriteValue()
+            Next
             TblPuzzlesBindingSource.EndEdit()
             TblPuzzlesTableAdapter.Update(Pzl_DataSet.Tables("tblPuzzles"))
         Catch ex As Exception
@@ -171,13 +175,13 @@ Public Class frmMain
 
         'Update counts
         lblFourFound.Text = CStr(cnt4) & " of " & CStr(tot4) & " found"
-        ' The flags are only ever set here, never cleared, so they stay True once a length is
-        ' complete.
-        If cnt4 = tot4 Then FourComplete = True
+        ' The flags are set from this puzzle's counts each time, so a length completed in another
+        ' puzzle does not count here.
+        FourComplete = (cnt4 = tot4)
         lblFiveFound.Text = CStr(cnt5) & " of " & CStr(tot5) & " found"
-        If cnt5 = tot5 Then FiveComplete = True
+        FiveComplete = (cnt5 = tot5)
         lblSixFound.Text = CStr(cnt6) & " of " & CStr(tot6) & " found"
-        If cnt6 = tot6 Then SixComplete = True
+        SixComplete = (cnt6 = tot6)
 
         Return True
 
@@ -204,9 +208,10 @@ Public Class frmMain
         frmPrint.txtAnswers.Text = txtFourAvail.Text & " / " & txtFiveAvail.Text & " / " & txtSixAvail.Text
 
         Dim foo As String
-        foo = CStr((UBound(Split(txtFourAvail.Text, ",")) + 1)) & " - 4 Letter Words, "
-        foo = foo & CStr((UBound(Split(txtFiveAvail.Text, ",")) + 1)) & " - 5 Letter Words, "
-        foo = foo & CStr((UBound(Split(txtSixAvail.Text, ",")) + 1)) & " - 6 Letter Words"
+        ' An empty list splits into one empty piece, so it counts 0 rather than UBound + 1.
+        foo = CStr(IIf(txtFourAvail.TextLength > 0, UBound(Split(txtFourAvail.Text, ",")) + 1, 0)) & " - 4 Letter Words, "
+        foo = foo & CStr(IIf(txtFiveAvail.TextLength > 0, UBound(Split(txtFiveAvail.Text, ",")) + 1, 0)) & " - 5 Letter Words, "
+        foo = foo & CStr(IIf(txtSixAvail.TextLength > 0, UBound(Split(txtSixAvail.Text, ",")) + 1, 0)) & " - 6 Letter Words"
         frmPrint.txtClues.Text = foo
 
     End Sub
