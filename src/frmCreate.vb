@@ -33,6 +33,8 @@ Public Class frmCreate
         End If
 
         stsProgress.Visible = True
+        ' A search cancelled before leaves the flag set; this one starts without it.
+        tmpCancel = False
         txtFourFound.Text = ""
         txtFiveFound.Text = ""
         txtSixFound.Text = ""

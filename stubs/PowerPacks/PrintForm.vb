@@ -20,10 +20,16 @@ Namespace Microsoft.VisualBasic.PowerPacks.Printing
             container.Add(Me)
         End Sub
 
-        ''' <summary>Prints one page: the form drawn as it shows, scaled to fit the margins.</summary>
+        ''' <summary>Prints one page: the form's client area as it shows, scaled to fit the margins.</summary>
         Public Sub Print()
-            Using page As New Bitmap(Form.Width, Form.Height), doc As New PrintDocument()
-                Form.DrawToBitmap(page, New Rectangle(0, 0, page.Width, page.Height))
+            ' Mono's DrawToBitmap leaves out a form's controls, so the page is copied from the screen
+            ' once the form has painted itself anew.
+            Form.Refresh()
+            Dim area As Rectangle = Form.RectangleToScreen(Form.ClientRectangle)
+            Using page As New Bitmap(area.Width, area.Height), doc As New PrintDocument()
+                Using g As Graphics = Graphics.FromImage(page)
+                    g.CopyFromScreen(area.Location, Point.Empty, area.Size)
+                End Using
                 doc.DocumentName = DocumentName
                 If PrinterSettings IsNot Nothing Then doc.PrinterSettings = PrinterSettings
                 If PrintAction = PrintAction.PrintToFile Then
