@@ -267,9 +267,9 @@ Public Class frmMain
         strSixFound = txtSixFound.Text
 
         For cntrFour = 0 To UBound(strFourWords) 'loop through 4 letter words
-            ' Trim strips the space left by ", " separators. An empty entry is never picked,
-            ' because InStr with an empty search string returns 1.
-            If InStr(strFourFound, Trim(strFourWords(cntrFour))) = 0 Then 'if word is not in foudn words (textbox)
+            ' Trim strips the space left by ", " separators. An empty entry, which is all that an
+            ' empty list splits into, is skipped: InStr finds nothing in an empty found box.
+            If Trim(strFourWords(cntrFour)) <> "" And InStr(strFourFound, Trim(strFourWords(cntrFour))) = 0 Then 'if word is not in foudn words (textbox)
                 'word did not match list so store it for use later.
                 strWord = strFourWords(cntrFour)
                 ' Takes the first unfound word, checking 4-letter words first, then 5, then 6.
@@ -278,14 +278,14 @@ Public Class frmMain
         Next
 
         For cntrFive = 0 To UBound(strFiveWords) 'loop through 5 letter words
-            If InStr(strFiveFound, Trim(strFiveWords(cntrFive))) = 0 Then
+            If Trim(strFiveWords(cntrFive)) <> "" And InStr(strFiveFound, Trim(strFiveWords(cntrFive))) = 0 Then
                 strWord = strFiveWords(cntrFive)
                 GoTo BuildHintWord
             End If
         Next
 
         For cntrSix = 0 To UBound(strSixWords) 'loop through 6 letter words
-            If InStr(strSixFound, Trim(strSixWords(cntrSix))) = 0 Then
+            If Trim(strSixWords(cntrSix)) <> "" And InStr(strSixFound, Trim(strSixWords(cntrSix))) = 0 Then
                 strWord = strSixWords(cntrSix)
                 GoTo BuildHintWord
             End If
