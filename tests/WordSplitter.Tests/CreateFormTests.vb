@@ -2,13 +2,6 @@
 Public Class CreateFormTests
     Inherits FormTest
 
-    Private Sub Calculate(ByVal phrase As String)
-        Forms.frmCreate.Show()
-        Forms.frmCreate.txtWIP.Text = phrase
-        Forms.frmCreate.btnCalculate.PerformClick()
-        WaitFor(Function() Forms.frmCreate.btnCalculate.Enabled)
-    End Sub
-
     <Fact>
     Public Sub CalculateFindsTheDictionaryWordsInThePhrase()
         Calculate("Node")

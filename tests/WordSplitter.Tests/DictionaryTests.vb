@@ -24,10 +24,7 @@ Public Class DictionaryTests
         Assert.Equal(1L, Count("tblDictionary_5", "qzqzq"))
         Forms.frmDictionary.Close()
 
-        Forms.frmCreate.Show()
-        Forms.frmCreate.txtWIP.Text = "qzqzq"
-        Forms.frmCreate.btnCalculate.PerformClick()
-        WaitFor(Function() Forms.frmCreate.btnCalculate.Enabled)
+        Calculate("qzqzq")
         Assert.Equal("qzqzq, ", Forms.frmCreate.txtFiveFound.Text)
     End Sub
 

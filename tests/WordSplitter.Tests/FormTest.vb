@@ -53,6 +53,14 @@ Public MustInherit Class FormTest
         Forms.frmOpen.btnOpen.PerformClick()
     End Sub
 
+    ' Types a phrase into Create Puzzle, clicks Calculate and waits for the search to end.
+    Protected Sub Calculate(ByVal phrase As String)
+        Forms.frmCreate.Show()
+        Forms.frmCreate.txtWIP.Text = phrase
+        Forms.frmCreate.btnCalculate.PerformClick()
+        WaitFor(Function() Forms.frmCreate.btnCalculate.Enabled)
+    End Sub
+
     ' Types into a text box and presses Enter.
     Protected Sub TypeAndEnter(ByVal box As TextBox, ByVal text As String)
         box.Text = text
