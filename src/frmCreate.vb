@@ -61,7 +61,8 @@ Public Class frmCreate
     End Function
 
     Public Function CalculateWords()
-        Dim strWIP As String = txtWIP.Text
+        ' This runs on the worker thread, so the typed phrase is read on the UI thread.
+        Dim strWIP As String = Me.Invoke(New Func(Of String)(Function() txtWIP.Text))
         Dim strWord, strFours, strFives As String
         Dim found As System.Data.DataRow()
         Dim foundfives As System.Data.DataRow()
@@ -333,7 +334,7 @@ Public Class frmCreate
     End Sub
 
     Private Sub btnSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSave.Click
-        SavePuzzle()
+        If Not SavePuzzle() Then Exit Sub
         ClearFields()
     End Sub
 
@@ -369,6 +370,7 @@ Public Class frmCreate
         Catch ex As Exception
             stsMessage.Text = "Update failed; puzzle may not have been saved :("
             Beep()
+            blResult = False
         End Try
 
         ' ClearBeforeFill reloads the table from the database. A row that failed to save therefore
@@ -398,7 +400,7 @@ Public Class frmCreate
     End Sub
 
     Private Sub btnSavePlay_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSavePlay.Click
-        SavePuzzle()
+        If Not SavePuzzle() Then Exit Sub
         'Run the puzzle after created;
         'saves having to re-find it in the main screen
 
