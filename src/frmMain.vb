@@ -24,9 +24,8 @@ Public Class frmMain
     'sub that listens for submission of word
     Private Sub txtWIP_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtWIP.KeyPress
 
-        ' Character 13 is Enter. Marking it handled keeps the Enter from reaching the single-line
-        ' box.
-        If Asc(e.KeyChar) = 13 Then 'enter key is pressed
+        ' Marking the Enter handled keeps it from reaching the single-line box.
+        If Asc(e.KeyChar) = Keys.Return Then 'enter key is pressed
             e.Handled = True
             SubmitWord()
         End If
@@ -58,13 +57,9 @@ Public Class frmMain
         Dim res As Object = True
         Dim avCtrl As System.Windows.Forms.Control
         Dim foundCtrl As System.Windows.Forms.Control
-        Dim tmpMessage As String
 
         ' The word is shown in uppercase, while the lists are compared and stored in lowercase.
         txtWIP.Text = StrConv(txtWIP.Text, VbStrConv.Uppercase)
-
-        'set the string to check the correct textbox for the word.
-        tmpMessage = "Word = '" & txtWIP.Text & "'"
 
         ' Maps the typed length onto a case: 4 letters gives 0, 5 gives 1 and 6 gives 2. Any other
         ' length, including an empty box, is rejected before any lookup.
@@ -207,12 +202,12 @@ Public Class frmMain
         frmPrint.txtWordPhrase.Text = lblWordPhrase.Text
         frmPrint.txtAnswers.Text = txtFourAvail.Text & " / " & txtFiveAvail.Text & " / " & txtSixAvail.Text
 
-        Dim foo As String
+        Dim strClues As String
         ' An empty list splits into one empty piece, so it counts 0 rather than UBound + 1.
-        foo = CStr(IIf(txtFourAvail.TextLength > 0, UBound(Split(txtFourAvail.Text, ",")) + 1, 0)) & " - 4 Letter Words, "
-        foo = foo & CStr(IIf(txtFiveAvail.TextLength > 0, UBound(Split(txtFiveAvail.Text, ",")) + 1, 0)) & " - 5 Letter Words, "
-        foo = foo & CStr(IIf(txtSixAvail.TextLength > 0, UBound(Split(txtSixAvail.Text, ",")) + 1, 0)) & " - 6 Letter Words"
-        frmPrint.txtClues.Text = foo
+        strClues = CStr(IIf(txtFourAvail.TextLength > 0, UBound(Split(txtFourAvail.Text, ",")) + 1, 0)) & " - 4 Letter Words, "
+        strClues = strClues & CStr(IIf(txtFiveAvail.TextLength > 0, UBound(Split(txtFiveAvail.Text, ",")) + 1, 0)) & " - 5 Letter Words, "
+        strClues = strClues & CStr(IIf(txtSixAvail.TextLength > 0, UBound(Split(txtSixAvail.Text, ",")) + 1, 0)) & " - 6 Letter Words"
+        frmPrint.txtClues.Text = strClues
 
     End Sub
 
