@@ -8,8 +8,7 @@ Public Class frmOpen
     End Sub
 
     Private Function OpenPuzzle()
-        Dim Ans As New Object
-        Ans = True
+        Dim Ans As Object = True
         If QryOpenViewDataGridView.CurrentRow Is Nothing Then Return False
         ' get all columns for the requested puzzle
         frmMain.TblPuzzlesBindingSource.Filter = "PuzzleID=" & QryOpenViewDataGridView.CurrentRow.Cells(0).Value
