@@ -71,7 +71,7 @@ Public Class frmCreate
 
         Dim Filter As String
         Dim iWordNum As Integer
-        Dim iMaxSix As Integer
+        Dim iMaxFour As Integer
         Dim iFourCount, iFiveCount, iSixCount As Integer
         Dim delSendToForm As New SendToForm(AddressOf SendData)
         Dim winResponse As Integer
@@ -96,8 +96,8 @@ Public Class frmCreate
         strWIP = Replace(strWIP, " ", "") 'Remove spaces
         strWIP = Replace(strWIP, "-", "") 'Remove dashes
 
-        iMaxSix = Factorial(Len(strWIP), 4)
-        Me.Invoke(delSendToForm, New Object() {iMaxSix, "", "MAX"})
+        iMaxFour = Factorial(Len(strWIP), 4)
+        Me.Invoke(delSendToForm, New Object() {iMaxFour, "", "MAX"})
 
         'First Loop: Start at first character of name
         For iPos4 = 1 To Len(strWIP)
